@@ -14,6 +14,8 @@ Public Class frmMain
                 End Try
             ElseIf btnOpenFolder.Checked = True Then
                 Try
+                    ' Explorer opens its default folder for a path that isn't there, so check first.
+                    If Not System.IO.Directory.Exists(txtSolution.Text) Then Throw New System.IO.DirectoryNotFoundException(txtSolution.Text)
                     System.Diagnostics.Process.Start("explorer.exe", txtSolution.Text)
                 Catch ex As Exception
                     MsgBox("No Such Folder Found")

@@ -2,7 +2,7 @@ Public Class MainFormTests
 
     <Theory>
     <InlineData("btnOpenFile", "tool.sh", "tool.sh", "")>
-    <InlineData("btnOpenFolder", "explorer.exe", "/tmp/my folder", "/tmp/my folder")>
+    <InlineData("btnOpenFolder", "explorer.exe", "/tmp", "/tmp")>
     <InlineData("btnUrl", "http://example.com/page", "http://example.com/page", "")>
     Public Sub OptionOpensTheResource(optionName As String, opened As String, resource As String, arguments As String)
         Using opener As New Opener(), form = ShownMain()
@@ -44,8 +44,10 @@ Public Class MainFormTests
     <InlineData("", "btnOpenFile", "Please fill in a Value in the TextBox provied above")>
     <InlineData("/no/such/file", "btnOpenFile", "Invalid path Provided in the TextBox")>
     <InlineData("http://nothing.opens/this", "btnUrl", "Error: ")>
+    <InlineData("/no/such/folder", "btnOpenFolder", "No Such Folder Found")>
     Public Sub FailuresAreToldInAMessage(resource As String, optionName As String, message As String)
-        Using form = ShownMain()
+        Using opener As New Opener(), form = ShownMain()
+            opener.Place("explorer.exe")
             form.txtSolution.Text = resource
             CType(form.GroupBox1.Controls(optionName), RadioButton).Checked = True
             Assert.StartsWith(message, MessageOf(form.Button1))
