@@ -1,7 +1,6 @@
 Public Class frmMain
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim Name As String = My.User.Name
         ' Only an empty box is rejected; a box holding just spaces passes on to the chosen option.
         If Not txtSolution.Text = "" Then
             If btnOpenFile.Checked = True Then
